@@ -42,8 +42,8 @@ Public Class frmDocument
 			fs = New FileStream(strFile, FileMode.CreateNew)
 
 			' Einen Writer erzeugen und in das File schreiben
-			sw = New StreamWriter(fs, System.Text.Encoding.UTF7)
-			sw.WriteLine("<?xml version='1.0' encoding='iso-8859-1'?>")
+			sw = New StreamWriter(fs, System.Text.Encoding.UTF8)
+			sw.WriteLine("<?xml version='1.0' encoding='utf-8'?>")
 			' ReplaceSpecialChars runs with True here and with False in LoadDoc, so the two
 			' directions must stay a matching pair.
 			sw.Write(ReplaceSpecialChars(m_objFirma.SaveToXML, True))
@@ -59,7 +59,7 @@ Public Class frmDocument
 
 			' False turns off byte order mark detection, so the file is always read with the
 			' encoding given here.
-			Dim sr As New StreamReader(strFile, System.Text.Encoding.UTF7, False)
+			Dim sr As New StreamReader(strFile, System.Text.Encoding.UTF8, False)
 			Dim strDoc As String
 
 			' Cursor auf Wait stellen

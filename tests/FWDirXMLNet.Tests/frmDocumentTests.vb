@@ -22,7 +22,7 @@ Public Class frmDocumentTests
 			Dim strFile As String = IO.Path.GetTempFileName()
 			Dim frm As New frmDocument
 
-			IO.File.WriteAllText(strFile, "<?xml version='1.0' encoding='iso-8859-1'?>" & vbCrLf & "<Firma>" & vbCrLf & _
+			IO.File.WriteAllText(strFile, "<?xml version='1.0' encoding='utf-8'?>" & vbCrLf & "<Firma>" & vbCrLf & _
 				"<Name>M&uuml;ller &amp; S&ouml;hne</Name>" & vbCrLf & "<Node>7</Node>" & vbCrLf & _
 				"<Adresse>" & vbCrLf & "<Node>7</Node>" & vbCrLf & "<Name>Zander</Name>" & vbCrLf & "</Adresse>" & vbCrLf & _
 				"<Adresse>" & vbCrLf & "<Node>7</Node>" & vbCrLf & "<Name>&Auml;bel &lt;Gro&szlig;&gt;</Name>" & vbCrLf & "</Adresse>" & vbCrLf & _
@@ -53,7 +53,7 @@ Public Class frmDocumentTests
 			Next
 			frm.SaveDoc(strFile)
 
-			Dim strDatei As String = IO.File.ReadAllText(strFile, Text.Encoding.UTF7)
+			Dim strDatei As String = IO.File.ReadAllText(strFile, Text.Encoding.UTF8)
 			Assert.Contains("&Ouml;zt&uuml;rk &lt;&Auml;&Ouml;&Uuml;&gt;", strDatei)
 			Assert.Contains("Ma&szlig; &amp;auml;", strDatei)
 			Assert.DoesNotContain("ü", strDatei)
