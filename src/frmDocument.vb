@@ -90,8 +90,6 @@ Public Class frmDocument
 		End Sub
 
 		Private Sub trvBaum_AfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles trvBaum.AfterSelect
-			Dim objAdresse As New clsAdresse
-
 			' The root node has no parent and is skipped, so selecting it leaves the last address
 			' on screen.
 			If Not e.Node.Parent Is Nothing Then
