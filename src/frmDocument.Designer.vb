@@ -19,7 +19,7 @@ Partial Class frmDocument
 		'Do not modify it using the code editor.
 		Friend WithEvents trvBaum As System.Windows.Forms.TreeView
 		Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
-		Public WithEvents lblName As System.Windows.Forms.Label
+		Public WithEvents lblAnrede As System.Windows.Forms.Label
 		Public WithEvents txtTyp As System.Windows.Forms.TextBox
 		Public WithEvents txtInternet As System.Windows.Forms.TextBox
 		Public WithEvents Label1 As System.Windows.Forms.Label
@@ -103,7 +103,7 @@ Partial Class frmDocument
 			Me.Label3 = New System.Windows.Forms.Label
 			Me.Label2 = New System.Windows.Forms.Label
 			Me.Label1 = New System.Windows.Forms.Label
-			Me.lblName = New System.Windows.Forms.Label
+			Me.lblAnrede = New System.Windows.Forms.Label
 			Me.Label7 = New System.Windows.Forms.Label
 			Me.SuspendLayout()
 			'
@@ -656,18 +656,18 @@ Partial Class frmDocument
 			Me.Label1.TabIndex = 43
 			Me.Label1.Text = "Adresstyp"
 			'
-			'lblName
+			'lblAnrede
 			'
-			Me.lblName.AutoSize = True
-			Me.lblName.BackColor = System.Drawing.SystemColors.Control
-			Me.lblName.Cursor = System.Windows.Forms.Cursors.Default
-			Me.lblName.ForeColor = System.Drawing.SystemColors.ControlText
-			Me.lblName.Location = New System.Drawing.Point(288, 48)
-			Me.lblName.Name = "lblName"
-			Me.lblName.RightToLeft = System.Windows.Forms.RightToLeft.No
-			Me.lblName.Size = New System.Drawing.Size(41, 13)
-			Me.lblName.TabIndex = 42
-			Me.lblName.Text = "Anrede"
+			Me.lblAnrede.AutoSize = True
+			Me.lblAnrede.BackColor = System.Drawing.SystemColors.Control
+			Me.lblAnrede.Cursor = System.Windows.Forms.Cursors.Default
+			Me.lblAnrede.ForeColor = System.Drawing.SystemColors.ControlText
+			Me.lblAnrede.Location = New System.Drawing.Point(288, 48)
+			Me.lblAnrede.Name = "lblAnrede"
+			Me.lblAnrede.RightToLeft = System.Windows.Forms.RightToLeft.No
+			Me.lblAnrede.Size = New System.Drawing.Size(41, 13)
+			Me.lblAnrede.TabIndex = 42
+			Me.lblAnrede.Text = "Anrede"
 			'
 			'Label7
 			'
@@ -686,7 +686,7 @@ Partial Class frmDocument
 			'
 			Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
 			Me.ClientSize = New System.Drawing.Size(720, 365)
-			Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.Label7, Me.Label23, Me.Label22, Me.Label20, Me.Label19, Me.Label16, Me.Label14, Me.Label13, Me.Label12, Me.Label11, Me.Label10, Me.Label9, Me.Label8, Me.Label6, Me.Label5, Me.Label4, Me.Label3, Me.Label2, Me.Label1, Me.lblName, Me.txtTyp, Me.txtInternet, Me.txtMobiltelefon, Me.txtFax, Me.txtOrt, Me.txtFunktion, Me.txtVorname, Me.txtKennzeichen, Me.txtTitel, Me.txtEMail, Me.txtTelefon2, Me.txtLand, Me.txtTelefon, Me.txtPLZ, Me.txtStrasse, Me.txtName3, Me.txtAbteilung, Me.txtName2, Me.txtName, Me.txtAnrede, Me.trvBaum})
+			Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.Label7, Me.Label23, Me.Label22, Me.Label20, Me.Label19, Me.Label16, Me.Label14, Me.Label13, Me.Label12, Me.Label11, Me.Label10, Me.Label9, Me.Label8, Me.Label6, Me.Label5, Me.Label4, Me.Label3, Me.Label2, Me.Label1, Me.lblAnrede, Me.txtTyp, Me.txtInternet, Me.txtMobiltelefon, Me.txtFax, Me.txtOrt, Me.txtFunktion, Me.txtVorname, Me.txtKennzeichen, Me.txtTitel, Me.txtEMail, Me.txtTelefon2, Me.txtLand, Me.txtTelefon, Me.txtPLZ, Me.txtStrasse, Me.txtName3, Me.txtAbteilung, Me.txtName2, Me.txtName, Me.txtAnrede, Me.trvBaum})
 			Me.Name = "frmDocument"
 			Me.Text = "frmDocument"
 			Me.ResumeLayout(False)
